@@ -3,14 +3,14 @@ Imports DmcpTool
 <Collection("UI")>
 Public Class MainWindowTests
 
-    Private Shared Function StartMain() As MainForm
+    Friend Shared Function StartMain() As MainForm
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Dim f As New MainForm()
         f.Show()
         Return f
     End Function
 
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+    Friend Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
         target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
 

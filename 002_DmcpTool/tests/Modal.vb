@@ -17,7 +17,9 @@ Public Class Modal
                                        If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) Then
                                            seen.Add(f)
                                            Shown.Add(TextOf(f))
-                                           f.DialogResult = answer(f)
+                                           ' Posted, so that a window the answer opens is answered too.
+                                           Dim target = f
+                                           f.BeginInvoke(New MethodInvoker(Sub() target.DialogResult = answer(target)))
                                        End If
                                    Next
                                End Sub

@@ -551,6 +551,7 @@ Console.WriteLine("com open =  " + sSetCommAttribute);
 					}
 					// ReadFile returns 1 on success even when actualRead is 0.
 					if ( nStatus == 1) {
+						nResult = 0;
 						break ;
 					}else{
 						// 通信エラー時は再トライ
@@ -610,7 +611,10 @@ Console.WriteLine("com open =  " + sSetCommAttribute);
 							// bBuf must hold the whole frame plus one byte for the trailing zero;
 							// an overflow throws and the method returns -1.
 							bBuf[nPos++] = bBuffer[0];
-							if(bBuffer[0] == cTerm)break;
+							if(bBuffer[0] == cTerm){
+								nResult = 0;
+								break;
+							}
 						}else{
 							// 通信エラー時は再トライ
 							continue;
