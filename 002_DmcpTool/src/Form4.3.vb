@@ -33,9 +33,9 @@ Partial Public Class Form4
 
     Public Interval As Integer
     Public AbortFlg As Boolean
-    Public cmdInterrupt As String
+    Public cmdInterrupt As String = ""
     Public Shared bRunning As Boolean
-    Private timerCallback As TimerCallback
+    Private timerCallback As TimerCallback = AddressOf ThreadMethod
     Private Shared timer As System.Threading.Timer
 
     Private Sub Button55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button55.Click
@@ -278,6 +278,8 @@ SAFE_EXIT:
 
     Private Function AbortTimer()
 
+        ' Called by the tick itself, which StopTimer must not wait for.
+        bRunning = False
         Call StopTimer()
         ' AbortFlg makes later ticks exit early and makes Form4_Closed show the COM_ABORT message.
         ' Setting DialogResult closes the modal dialog.

@@ -6,7 +6,7 @@ Partial Public Class Form5
 
     Public Interval As Integer
     Public AbortFlg As Boolean
-    Public cmdInterrupt As String
+    Public cmdInterrupt As String = ""
     Public Shared bRunning As Boolean
     ''' <summary>
     ''' The timer is Shared, so only one poll timer exists across all instances, and StopTimer
@@ -51,6 +51,8 @@ Partial Public Class Form5
     ''' touches the port. DialogResult OK closes the dialog.
     ''' </summary>
     Private Function AbortTimer()
+        ' Called by the tick itself, which StopTimer must not wait for.
+        bRunning = False
         StopTimer()
         AbortFlg = True
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
