@@ -16,7 +16,8 @@ Public Class MonitorTests
                                      If mon Is Nothing Then Return DialogResult.OK
                                      If DateTime.Now - start > Deadline Then Return DialogResult.OK
                                      If readings Is Nothing Then
-                                         If mon.Label16.Text = "" Then Return DialogResult.None
+                                         ' Label44 is the last reading a tick sets.
+                                         If mon.Label44.Text = "" Then Return DialogResult.None
                                          readings = String.Join("|", mon.Label16.Text, mon.Label26.Text, mon.Label14.Text, mon.Label12.Text, mon.Label62.Text, mon.Label52.Text)
                                          leds = String.Join("|", mon.led21.Text, mon.led22.Text, mon.led23.Text)
                                          mon.Button10.PerformClick()
