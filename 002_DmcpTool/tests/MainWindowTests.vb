@@ -109,10 +109,15 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AboutOpensAndExitCloses()
         Dim f = StartMain()
-        Using m As New Modal(DialogResult.OK)
+        Dim version As String = Nothing
+        Using m As New Modal(Function(a)
+                                 version = CType(a, AboutForm).Label2.Text
+                                 Return DialogResult.OK
+                             End Function)
             f.MenuItem6.PerformClick()
             Assert.Equal({MyResource.GetString("APP_TITLE")}, m.Shown)
         End Using
+        Assert.Matches("^Version \d+(\.\d+)+$", version)
         f.MenuItem18.PerformClick()
         Assert.False(f.Visible)
     End Sub
