@@ -8,7 +8,8 @@ stand-in) at its slave side, and answers frames as the unit would:
 BCC is the XOR of every byte after STX up to and including ETX. Frames for another unit number
 or with a wrong BCC get no answer. 0101 reads and 0102 writes memory words, 0501 gives the two
 information strings, 0601 the six status bytes; any other command (30050001, ...) is
-acknowledged with no data. Every frame taken and every answer is logged.
+acknowledged with no data. A read or write of an address that the data file does not hold is
+refused with response code 1100 and no data. Every frame taken and every answer is logged.
 
 usage: unit.py LINK DATAFILE [LOGFILE]
 DATAFILE lines: "unit N", "info "MODEL" "VERSION"", "status B0 B1 B2 B3 B4 B5",
@@ -51,14 +52,16 @@ class Unit:
         self.log = log
 
     def answer(self, text):
-        """text: the frame between STX and ETX; returns the reply's data, or None."""
+        """text: the frame between STX and ETX; returns the reply's data, False to refuse, or None."""
         node, cmd, body = text[0:2], text[5:9], text[9:]
         if not node.isdigit() or int(node) != self.number:
             return None
         if cmd in ("0101", "0102"):
             kind, addr, count = int(body[0:2], 16), int(body[2:6], 16), int(body[8:12], 16)
+            if any((kind, addr + i) not in self.mem for i in range(count)):
+                return False
             if cmd == "0101":
-                return "".join(self.mem.get((kind, addr + i), "0000") for i in range(count))
+                return "".join(self.mem[(kind, addr + i)] for i in range(count))
             for i in range(count):
                 self.mem[(kind, addr + i)] = body[12 + 4 * i:16 + 4 * i]
             return ""
@@ -80,7 +83,8 @@ class Unit:
         if data is None:
             self.log("   (not for this unit, no answer)")
             return None
-        body = ("%02d0000%s0000%s" % (self.number, text[5:9], data)).encode("ascii") + bytes([ETX])
+        code, data = ("1100", "") if data is False else ("0000", data)
+        body = ("%02d0000%s%s%s" % (self.number, text[5:9], code, data)).encode("ascii") + bytes([ETX])
         self.log("-> %s" % body[:-1].decode("ascii"))
         return bytes([STX]) + body + bytes([bcc(body)])
 

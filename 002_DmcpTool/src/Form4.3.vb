@@ -58,11 +58,19 @@ Partial Public Class Form4
     Private Shared Sub ThreadMethod(ByVal param As Object)
         Dim nErrorCode As Integer
 
+        ' The timer calls from a pool thread; the tick runs on the dialog's own thread, the only
+        ' one that may set its controls.
+        If CType(param, Form4).InvokeRequired Then
+            CType(param, Form4).Invoke(New TimerCallback(AddressOf ThreadMethod), param)
+            Exit Sub
+        End If
+
         Comm.ComCtrlBase.DoDrawEvent()
 
-        ' Once a stop is requested, the tick leaves without touching the port.
+        ' Once a stop is requested, the tick leaves without touching the port or bRunning, which
+        ' belongs to a tick already running.
         If [Global].bToStopCommThread Then
-            GoTo SAFE_EXIT
+            Exit Sub
         Else
             ' bRunning is set only after the stop check, so StopTimer waits only for a tick that
             ' has actually started.
@@ -95,6 +103,9 @@ Partial Public Class Form4
         If 0 < form.cmdInterrupt.Length Then
             main.ExcuteCommandSimple(form.cmdInterrupt, nErrorCode)
             form.cmdInterrupt = ""
+            If 0 <> nErrorCode Then
+                GoTo ERROR_EXIT
+            End If
             Call form.EnableButtons(True)
         End If
 
@@ -241,8 +252,8 @@ Partial Public Class Form4
 ERROR_EXIT:
         Call form.AbortTimer()
 SAFE_EXIT:
-        ' Every path out of this method must reach this label. StopTimer spins until bRunning is
-        ' False, so a plain return would leave it waiting forever.
+        ' Every path out of this method after bRunning was set must reach this label. StopTimer
+        ' spins until bRunning is False, so a plain return would leave it waiting forever.
         bRunning = False
     End Sub
 
@@ -288,8 +299,9 @@ SAFE_EXIT:
     End Function
 
     ''' <summary>
-    ''' Raises the stop flag so new ticks return at once, waits for a tick already running, then
-    ''' clears the flag again so a later StartTimer is not blocked, and disposes the timer.
+    ''' Raises the stop flag so new ticks return at once, waits for a tick already running,
+    ''' disposes the timer, then clears the flag again so that later communication is not
+    ''' blocked.
     ''' </summary>
     Private Function StopTimer()
         [Global].bToStopCommThread = True
@@ -298,11 +310,11 @@ SAFE_EXIT:
             Comm.ComCtrlBase.DoDrawEvent()
         End While
 
-        [Global].bToStopCommThread = False
         If timer IsNot Nothing Then
             timer.Dispose()
             timer = Nothing
         End If
+        [Global].bToStopCommThread = False
 
     End Function
 

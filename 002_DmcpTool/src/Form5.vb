@@ -60,18 +60,19 @@ Partial Public Class Form5
 
     ''' <summary>
     ''' Raising bToStopCommThread makes any new tick return at once. The loop then pumps drawing
-    ''' events until the running tick clears bRunning. Only after that is the timer disposed.
+    ''' events until the running tick clears bRunning. Only after that is the timer disposed,
+    ''' and then the flag is cleared.
     ''' </summary>
     Private Function StopTimer()
         bToStopCommThread = True
         While (bRunning)
             ComCtrlBase.DoDrawEvent()
         End While
-        bToStopCommThread = False
         If timer IsNot Nothing Then
             timer.Dispose()
             timer = Nothing
         End If
+        bToStopCommThread = False
     End Function
 
     Private Sub Form4_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
@@ -87,19 +88,25 @@ Partial Public Class Form5
     End Sub
 
     ''' <summary>
-    ''' Runs on a thread-pool thread for each timer tick, with param holding this form. bRunning
-    ''' stays True while a tick is in progress, so StopTimer can wait until the tick is done with
-    ''' the serial link.
+    ''' Called on a thread-pool thread for each timer tick, with param holding this form, and run
+    ''' on the form's own thread, the only one that may set its controls. bRunning stays True
+    ''' while a tick is in progress, so StopTimer can wait until the tick is done with the serial
+    ''' link.
     ''' </summary>
     Private Shared Sub ThreadMethod(ByVal param As Object)
+        If CType(param, Form5).InvokeRequired Then
+            CType(param, Form5).Invoke(New TimerCallback(AddressOf ThreadMethod), param)
+            Exit Sub
+        End If
         ComCtrlBase.DoDrawEvent()
-        If bToStopCommThread = True Then GoTo EndMethod
+        ' A skipped tick leaves bRunning alone: it belongs to a tick already running.
+        If bToStopCommThread = True Then Exit Sub
 
         bRunning = True
 
         Dim nError As Integer
 
-        ' Resource strings read on this pool thread use the culture set here.
+        ' Resource strings read in this tick use the culture set here.
         MyResource.SetCultureByCommandLine()
 
         Console.WriteLine(Date.Now)
@@ -117,10 +124,13 @@ Partial Public Class Form5
 
         ' A command queued by Button22 on the UI thread is sent here, before the status read, so
         ' it goes over the link in turn with the poll reads. It is sent once, then cleared, and
-        ' the button is enabled again.
+        ' the button is enabled again; a failure aborts the dialog.
         If tmp.cmdInterrupt.Length > 0 Then
             m.ExcuteCommandSimple(tmp.cmdInterrupt, nError)
             tmp.cmdInterrupt = ""
+            If (nError <> 0) Then
+                GoTo AbortOperation
+            End If
             tmp.EnableButtons(True)
         End If
 
@@ -285,11 +295,11 @@ Partial Public Class Form5
             ' the short checks below on bits 8 to 11 never match.
             If (op_down(7) = 1) Then
                 UNIT_MONITOR._80_F000 = m.ReadUnitData(&H80, &HF000, 1, nError)
-                MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._80_F000(0), System.Globalization.NumberStyles.AllowHexSpecifier), _
-                            op_err)
                 If (nError <> 0) Then
                     GoTo AbortOperation
                 End If
+                MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._80_F000(0), System.Globalization.NumberStyles.AllowHexSpecifier), _
+                            op_err)
             End If
 
 
@@ -440,7 +450,8 @@ AbortOperation:
         tmp.AbortTimer()
         GoTo EndMethod
 
-' Every exit path comes through here, so bRunning is cleared and StopTimer's wait can end.
+' Every exit path after bRunning was set comes through here, so bRunning is cleared and
+' StopTimer's wait can end.
 EndMethod:
         bRunning = False
         Exit Sub

@@ -91,9 +91,9 @@ error_exit:
             Return
         End If
 
-        ' Two digits are enough for 60, so a third digit is refused. The range itself is checked
-        ' only when focus leaves.
-        If Interval.Text.Length >= 2 Then
+        ' Two digits are enough for 60, so a third digit is refused; selected digits are replaced
+        ' and do not count. The range itself is checked only when focus leaves.
+        If Interval.Text.Length - Interval.Controls.OfType(Of TextBox)().First().SelectionLength >= 2 Then
             e.Handled = True
         End If
 

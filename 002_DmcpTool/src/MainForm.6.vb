@@ -14,12 +14,13 @@ Partial Public Class MainForm
     Public WithEvents ComboBox2_31 As System.Windows.Forms.ComboBox
 
     Public Function SaveComParam() As Integer
+        Dim SW As TextWriter = Nothing
         Try
 
             Dim FilePath As String = _
                 System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\" & FNAME_COMPORT_SETTING
             ' Overwrites the file in Shift-JIS. LoadComParam reads it back with the same encoding.
-            Dim SW As TextWriter = New StreamWriter(FilePath, False, System.Text.Encoding.GetEncoding("sjis"))
+            SW = New StreamWriter(FilePath, False, System.Text.Encoding.GetEncoding("sjis"))
             Dim p As CompoWayParam = Com.Param
             For i As Integer = 0 To COM_PARAM_INFO.Length - 1
                 ' In Visual Basic an empty Title also equals Nothing, so saving stops at the first
@@ -90,6 +91,8 @@ Partial Public Class MainForm
         Catch ex As IOException
 
             Return -1
+        Finally
+            If SW IsNot Nothing Then SW.Close()
         End Try
 
         Return 0
@@ -115,11 +118,12 @@ Partial Public Class MainForm
         End Select
         Com.IntervalTimeout = Integer.Parse(COM_PARAM_INFO(6).DefValue)
 
+        Dim SR As TextReader = Nothing
         Try
             'ファイル名
             Dim FilePath As String = _
                 System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\" & FNAME_COMPORT_SETTING
-            Dim SR As TextReader = New StreamReader(FilePath, System.Text.Encoding.GetEncoding("sjis"))
+            SR = New StreamReader(FilePath, System.Text.Encoding.GetEncoding("sjis"))
 
             While SR.Peek() <> -1
                 Dim lines As String = SR.ReadLine()
@@ -127,7 +131,7 @@ Partial Public Class MainForm
 
                 ' Lines whose title matches no entry are ignored. If a title repeats, the later
                 ' line wins. A line without a comma throws IndexOutOfRangeException, which is not
-                ' caught here.
+                ' caught here; the file is closed all the same.
                 Select Case values(0)
                     Case COM_PARAM_INFO(0).Title
                         Com.Param.UnitNo = Integer.Parse(values(1))
@@ -183,6 +187,8 @@ Partial Public Class MainForm
             Return 0
         Catch ex As IOException
 
+        Finally
+            If SR IsNot Nothing Then SR.Close()
         End Try
         Return -1
     End Function
@@ -253,21 +259,20 @@ Partial Public Class MainForm
 
                 End Select
                 Select Case values(0)
-                    Case UNIT_PARAM_INFO(14).Title
+                    Case UNIT_PARAM_INFO(16).Title
                         ' The stored value is raw and divided by the rate, then shown with one
                         ' decimal. For example, 250 with a rate of 10 shows "25.0".
                         Me.TextBox1_1.Text = String.Format("{0:F1}", _
                             Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(16).ValueRate))
-                    Case UNIT_PARAM_INFO(15).Title
+                    Case UNIT_PARAM_INFO(17).Title
                         Me.TextBox1_2.Text = String.Format("{0:F1}", _
                             Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(17).ValueRate))
-                    Case UNIT_PARAM_INFO(16).Title
-                        ' The quotient is turned into a string and parsed as a whole number. A
-                        ' file value of 1234 with a rate of 10 gives "123.4", which fails to
-                        ' parse, and the whole load is reset.
+                    Case UNIT_PARAM_INFO(18).Title
+                        ' The quotient is kept whole, as FixUIValue keeps this box: CInt rounds
+                        ' halves to even, so 1234 with a rate of 10 gives "123".
                         Me.TextBox1_3.Text = String.Format("{0}", _
-                            Integer.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(18).ValueRate))
-                    Case UNIT_PARAM_INFO(17).Title
+                            CInt(CDbl(values(1)) / UNIT_PARAM_INFO(18).ValueRate))
+                    Case UNIT_PARAM_INFO(19).Title
                         Me.TextBox1_4.Text = String.Format("{0:F1}", _
                             Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(19).ValueRate))
 

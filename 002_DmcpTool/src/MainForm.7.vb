@@ -13,11 +13,12 @@ Partial Public Class MainForm
     ''' </summary>
     Public Function SaveSettingParam(ByVal filename As String) As Integer
         SaveSettingParam = -1   '実行結果（-1:エラー 0:正常)
+        Dim tw As TextWriter = Nothing
 
         Try
             ' Shift-JIS keeps the Japanese resource titles readable. False overwrites any existing
             ' file instead of appending.
-            Dim tw As TextWriter = New StreamWriter(filename, False, System.Text.Encoding.GetEncoding("sjis"))
+            tw = New StreamWriter(filename, False, System.Text.Encoding.GetEncoding("sjis"))
 
             tw.WriteLine(MyResource.GetString("UNIT_PARAM_INFO_FILECHECKID"))
             tw.WriteLine(UNIT_PARAM_INFO(0).Title & "," & TextBox1.Text)
@@ -35,13 +36,12 @@ Partial Public Class MainForm
             ' Parse throws.
             tw.WriteLine(String.Format("{0},{1}", UNIT_PARAM_INFO(12).Title, Integer.Parse(dlgSpetialSetting.ComboBox5.Text)))
             tw.WriteLine(String.Format("{0}", UNIT_PARAM_INFO(13).Title))
-            ' Each entry is written multiplied by the ValueRate of the UNIT_PARAM_INFO index named
-            ' on this line, not the index of its title. With a rate of 10, an entry of 2.5 is
-            ' written as 25.
-            tw.WriteLine(String.Format("{0},{1}", UNIT_PARAM_INFO(14).Title, Double.Parse(TextBox1_1.Text) * UNIT_PARAM_INFO(16).ValueRate))
-            tw.WriteLine(String.Format("{0},{1}", UNIT_PARAM_INFO(15).Title, Double.Parse(TextBox1_2.Text) * UNIT_PARAM_INFO(17).ValueRate))
-            tw.WriteLine(String.Format("{0},{1}", UNIT_PARAM_INFO(16).Title, Double.Parse(TextBox1_3.Text) * UNIT_PARAM_INFO(18).ValueRate))
-            tw.WriteLine(String.Format("{0},{1}", UNIT_PARAM_INFO(17).Title, Double.Parse(TextBox1_4.Text) * UNIT_PARAM_INFO(19).ValueRate))
+            ' Each entry is written under its parameter's title, multiplied by that parameter's
+            ' ValueRate. With a rate of 10, an entry of 2.5 is written as 25.
+            tw.WriteLine(String.Format("{0},{1}", UNIT_PARAM_INFO(16).Title, Double.Parse(TextBox1_1.Text) * UNIT_PARAM_INFO(16).ValueRate))
+            tw.WriteLine(String.Format("{0},{1}", UNIT_PARAM_INFO(17).Title, Double.Parse(TextBox1_2.Text) * UNIT_PARAM_INFO(17).ValueRate))
+            tw.WriteLine(String.Format("{0},{1}", UNIT_PARAM_INFO(18).Title, Double.Parse(TextBox1_3.Text) * UNIT_PARAM_INFO(18).ValueRate))
+            tw.WriteLine(String.Format("{0},{1}", UNIT_PARAM_INFO(19).Title, Double.Parse(TextBox1_4.Text) * UNIT_PARAM_INFO(19).ValueRate))
             tw.WriteLine(String.Format("{0}", UNIT_PARAM_INFO(25).Title))
             tw.WriteLine(String.Format("{0},{1}", UNIT_PARAM_INFO(33).Title, ComboBox2_11.SelectedIndex))
             tw.WriteLine(String.Format("{0},{1}", UNIT_PARAM_INFO(34).Title, Double.Parse(TextBox2_11.Text) * UNIT_PARAM_INFO(34).ValueRate))
@@ -94,6 +94,8 @@ Partial Public Class MainForm
             Me.Text = ApplicationTitle & " - [" & filename & "]"
 
         Catch exc As Exception
+        Finally
+            If tw IsNot Nothing Then tw.Close()
         End Try
 
     End Function

@@ -401,7 +401,8 @@ err1:
                 recv_data = recv_frame.data.Substring(4, recv_frame.data.Length - 4)
             End If
 
-            ' Any non-negative receive result counts as 0. Negative results (-1, -2) are kept and
+            ' Any non-negative receive result counts as 0, unless the reply's end code or response
+            ' code refuses the command: that gives -1. Negative results (-1, -2) are kept. Both
             ' lead to another attempt.
             ret = IIf(nRet >= 0, 0, nRet)
             Select Case ret
@@ -425,7 +426,10 @@ err1:
                                     ret = 0
                                 End If
                             Case Else
+                                ret = -1
                         End Select
+                    Else
+                        ret = -1
                     End If
             End Select
 

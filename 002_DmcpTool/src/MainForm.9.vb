@@ -39,6 +39,10 @@ Partial Public Class MainForm
                 GoTo end_proc
             End If
 
+            ' Each block is built afresh: a failed upload leaves the block that it could not read
+            ' empty (Nothing).
+            ReDim UNIT_MEMORY._81_F000(6), UNIT_MEMORY._81_0000(5), UNIT_MEMORY._81_0010(4), UNIT_MEMORY._81_0020(4), UNIT_MEMORY._81_0030(4), _
+                UNIT_MEMORY._81_0040(4), UNIT_MEMORY._81_0050(4), UNIT_MEMORY._81_0060(4), UNIT_MEMORY._81_0070(4)
             ' 8.01.00 （81-F000）デバイスパラメータ
             UNIT_MEMORY._81_F000(0) = String.Format("{0:X4}", Int32.Parse(dlgSpetialSetting.TextBox1.Text, Globalization.NumberStyles.Any))
             UNIT_MEMORY._81_F000(1) = String.Format("{0:X4}", dlgSpetialSetting.ComboBox1.SelectedIndex)

@@ -38,6 +38,8 @@ Public Class MainWindowTests
         f.ComboBox2_32.SelectedIndex = 1
         f.dlgSpetialSetting.ComboBox2.SelectedIndex = 1
         Assert.Equal(0, f.SaveSettingParam(file))
+        ' Each value is written under its own parameter's title.
+        Assert.Contains(MainForm.UNIT_PARAM_INFO(16).Title & ",225", IO.File.ReadAllLines(file))
         Raise(f.MenuItem1, "OnPopup", EventArgs.Empty)
         Assert.True(f.MenuItem16.Enabled)
         f.MenuItem14.PerformClick()
@@ -61,7 +63,7 @@ Public Class MainWindowTests
     Public Sub OpenRefusesAFileWithTheWrongFirstLine()
         Dim f = StartMain()
         Dim file = IO.Path.GetTempFileName()
-        IO.File.WriteAllText(file, "SOMETHING ELSE" & vbCrLf & MyResource.GetString("UNIT_PARAM_INFO_TITLE15") & ",250" & vbCrLf)
+        IO.File.WriteAllText(file, "SOMETHING ELSE" & vbCrLf & MyResource.GetString("UNIT_PARAM_INFO_TITLE17") & ",250" & vbCrLf)
         f.TextBox1_1.Text = "25.0"
         Assert.Equal(-1, f.LoadSettingParam(file))
         Assert.Equal("20.0", f.TextBox1_1.Text)

@@ -135,7 +135,7 @@ Public Class UnitCommunicationTests
     End Sub
 
     <Fact>
-    Public Sub AnAbsentOrSilentUnitGivesTheErrorMessagesAndTheProgramGoesOn()
+    Public Sub AnAbsentSilentOrRefusingUnitGivesTheErrorMessagesAndTheProgramGoesOn()
         Dim f = MainWindowTests.StartMain()
         Environment.SetEnvironmentVariable("COM1", "/nonexistent/unit")
         Using m As New Modal(DialogResult.Yes)
@@ -151,6 +151,14 @@ Public Class UnitCommunicationTests
                 Assert.Equal({Msg("UPLOAD_CHECK"), Msg("UPLOAD_NG"), Msg("DOWNLOAD_NG"), Msg("INIT_CHECK"), Msg("COM_TIMEOUTERROR")}, m.Shown)
             End Using
             Assert.DoesNotContain("->", unit.Log)
+        End Using
+        ' This unit refuses the write of the channel setpoints, an address it does not hold.
+        Using unit As New UnitStandIn("mem 81 0020", "#")
+            Using m As New Modal(DialogResult.Yes)
+                f.MenuItem11.PerformClick()
+                Assert.Equal({Msg("DOWNLOAD_CHECK"), Msg("DOWNLOAD_NG")}, m.Shown)
+            End Using
+            Assert.DoesNotContain("operation", unit.Log)
         End Using
         Assert.Equal("20.0", f.TextBox1_1.Text)
         f.Close()

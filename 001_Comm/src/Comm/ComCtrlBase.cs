@@ -234,6 +234,7 @@ namespace Comm
 				// int.Parse throw here.
 				ports.Add(int.Parse(port.Substring(3, port.Length - 3)));
 			}
+			key.Close();
 			// Sorting happens on boxed ints, so the result runs 1, 2, 10 rather than in string
 			// order.
 			ports.Sort();

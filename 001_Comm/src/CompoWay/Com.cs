@@ -150,10 +150,10 @@ namespace CompoWay
 				this.command = "";
 				this.data = "";
 			}
-			// buf ends at ETX, so these two bytes are the last data byte and ETX; the real BCC
-			// byte is set by RecvMsg.
-			this.etx_code = buf[buf.Length-2];
-			this.bcc_code = buf[buf.Length-1];
+			// buf ends at ETX; the BCC is the byte after it, where rcv_byte holds one. RecvMsg reads
+			// the BCC on its own and sets it afterwards.
+			this.etx_code = buf[buf.Length-1];
+			if(cnt < rcv_byte.Length) this.bcc_code = rcv_byte[cnt];
 			return 0;
 		}
 	}
