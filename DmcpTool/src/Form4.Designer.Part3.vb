@@ -1,4 +1,4 @@
-Imports compoway
+Imports CompoWay
 Partial Class Form4
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,4 @@
-Imports compoway.Com
-Imports compoway.Compoet
-Imports DmcpTool.Common.Say
-Imports DmcpTool.FunctionTool
+Imports CompoWay.Com
 Imports System.Text
 
 Partial Public Class Form4

@@ -1,4 +1,4 @@
-Imports compoway.Compoway
+Imports CompoWay
 
 
 Partial Public Class MainForm
