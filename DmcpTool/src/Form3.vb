@@ -23,7 +23,7 @@ Public Class Form3
         prev_input_text = tb.Text
     End Sub
     'KeyPressイベントハンドラ
-    Private Sub Form1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress, TextBox2.KeyPress
+    Private Sub TextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress, TextBox2.KeyPress
         '半角数字だけ入力可
         Dim ctl As Boolean = False
         ' Ctrl+A to Ctrl+Z arrive as chars 1 to 26; letting them through keeps shortcuts such as
@@ -76,7 +76,7 @@ TEXTBOX_VALUE_VALID:
 
     End Sub
 
-    Private Sub Form2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _
+    Private Sub Form_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _
       TextBox1.KeyDown, TextBox2.KeyDown, ComboBox1.KeyDown, ComboBox2.KeyDown, ComboBox3.KeyDown, ComboBox4.KeyDown, ComboBox5.KeyDown _
     , Button1.KeyDown, Button2.KeyDown
         ' Shift+Enter moves focus backwards.

@@ -92,8 +92,6 @@ Partial Public Class Form4
             GoTo SAFE_EXIT
         End If
 
-        Dim SendFrame As CompoWay.SEND_FRAME = New CompoWay.SEND_FRAME
-        Dim RecvFrame As CompoWay.RECV_FRAME = New CompoWay.RECV_FRAME
         Dim nValue, nSign As Integer
         Dim dValueRate As Double
 
@@ -115,24 +113,23 @@ Partial Public Class Form4
             GoTo ERROR_EXIT
         End If
 
-        Dim bit_0_00(15) As Integer
-        Dim bit_0_01(15) As Integer
-        Dim bit_0_02(15) As Integer
-        Dim bit_0_03(15) As Integer
-        Dim bit_0_0(15) As Integer
-        Dim bit_0_1(15) As Integer
-        Dim bit_0_2(15) As Integer
+        Dim op_activate(15) As Integer
+        Dim op_down(15) As Integer
+        Dim op_up(15) As Integer
+        Dim op_open(15) As Integer
+        Dim op_stretch(15) As Integer
+        Dim op_overcurrent(15) As Integer
 
         ' Each status entry is a hex string, split into 16 bit flags indexed 0..15.
-        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(0), NumberStyles.AllowHexSpecifier), bit_0_00)
-        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(1), NumberStyles.AllowHexSpecifier), bit_0_01)
-        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(2), NumberStyles.AllowHexSpecifier), bit_0_02)
-        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(3), NumberStyles.AllowHexSpecifier), bit_0_03)
-        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(4), NumberStyles.AllowHexSpecifier), bit_0_0)
-        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(5), NumberStyles.AllowHexSpecifier), bit_0_1)
+        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(0), NumberStyles.AllowHexSpecifier), op_activate)
+        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(1), NumberStyles.AllowHexSpecifier), op_down)
+        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(2), NumberStyles.AllowHexSpecifier), op_up)
+        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(3), NumberStyles.AllowHexSpecifier), op_open)
+        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(4), NumberStyles.AllowHexSpecifier), op_stretch)
+        MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(5), NumberStyles.AllowHexSpecifier), op_overcurrent)
 
         For I As Integer = 0 To 3
-            If bit_0_00(I) = 0 Then
+            If op_activate(I) = 0 Then
                 Select Case I
                     Case 0
                         form.led21.ForeColor = Color.LimeGreen
@@ -146,25 +143,25 @@ Partial Public Class Form4
             Else
                 Select Case I
                     Case 0
-                        If bit_0_01(0) = 1 Or bit_0_02(0) = 1 Or bit_0_02(1) = 1 Then
+                        If op_down(0) = 1 Or op_up(0) = 1 Or op_up(1) = 1 Then
                             form.led21.ForeColor = Color.Red
                         Else
                             form.led21.ForeColor = Color.Black
                         End If
                     Case 1
-                        If bit_0_01(0) = 1 Or bit_0_03(0) = 1 Or bit_0_03(1) = 1 Then
+                        If op_down(0) = 1 Or op_open(0) = 1 Or op_open(1) = 1 Then
                             form.led22.ForeColor = Color.Red
                         Else
                             form.led22.ForeColor = Color.Black
                         End If
                     Case 2
-                        If bit_0_01(0) = 1 Or bit_0_0(0) = 1 Or bit_0_0(1) = 1 Then
+                        If op_down(0) = 1 Or op_stretch(0) = 1 Or op_stretch(1) = 1 Then
                             form.led23.ForeColor = Color.Red
                         Else
                             form.led23.ForeColor = Color.Black
                         End If
                     Case 3
-                        If bit_0_01(0) = 1 Or bit_0_1(0) = 1 Or bit_0_1(1) = 1 Then
+                        If op_down(0) = 1 Or op_overcurrent(0) = 1 Or op_overcurrent(1) = 1 Then
                             form.led24.ForeColor = Color.Red
                         Else
                             form.led24.ForeColor = Color.Black
@@ -224,7 +221,7 @@ Partial Public Class Form4
         nValue = Integer.Parse(UNIT_MONITOR._80_0000(3), NumberStyles.AllowHexSpecifier)
         ' nValue holds the unsigned form for the &H8000 and &H7FFF tests, and nSign holds the
         ' signed form for display. For example, "FFFE" is 65534 in nValue and -2 in nSign.
-        nSign = CType(Int16.Parse(UNIT_MONITOR._80_0000(3), NumberStyles.AllowHexSpecifier), Integer)
+        nSign = Int16.Parse(UNIT_MONITOR._80_0000(3), NumberStyles.AllowHexSpecifier)
         form.Label52.Text = CStr(IIf(&H8000 = nValue Or &H7FFF = nValue, strNotAvailable, String.Format("{0}", nSign)))
 
         UNIT_MONITOR._80_0010 = main.ReadUnitData(&H80, &H10, 4, nErrorCode)

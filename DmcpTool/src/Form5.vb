@@ -75,7 +75,7 @@ Partial Public Class Form5
         bToStopCommThread = False
     End Function
 
-    Private Sub Form4_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub Form5_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
         If (AbortFlg) Then
             MessageBox.Show((Me), MyResource.GetString("COM_ABORT"), MyResource.GetString("APP_TITLE"))
         End If
@@ -110,28 +110,24 @@ Partial Public Class Form5
         MyResource.SetCultureByCommandLine()
 
         Console.WriteLine(Date.Now)
-        Dim dat As Form5 = param
-        Dim tmp As Form5 = param
-        If (dat.AbortFlg = True) Then
+        Dim form As Form5 = param
+        If (form.AbortFlg = True) Then
             GoTo EndMethod
         End If
 
         ' The owner must be the MainForm. Its Com link and read methods are used on every tick.
-        Dim m As MainForm = tmp.Owner
-
-        Dim send_frame = New CompoWay.SEND_FRAME
-        Dim recv_frame = New CompoWay.RECV_FRAME
+        Dim m As MainForm = form.Owner
 
         ' A command queued by Button22 on the UI thread is sent here, before the status read, so
         ' it goes over the link in turn with the poll reads. It is sent once, then cleared, and
         ' the button is enabled again; a failure aborts the dialog.
-        If tmp.cmdInterrupt.Length > 0 Then
-            m.ExcuteCommandSimple(tmp.cmdInterrupt, nError)
-            tmp.cmdInterrupt = ""
+        If form.cmdInterrupt.Length > 0 Then
+            m.ExcuteCommandSimple(form.cmdInterrupt, nError)
+            form.cmdInterrupt = ""
             If (nError <> 0) Then
                 GoTo AbortOperation
             End If
-            tmp.EnableButtons(True)
+            form.EnableButtons(True)
         End If
 
         Dim NO_DISPLAY As String = MyResource.GetString("N/A_DISPLAY")
@@ -139,7 +135,7 @@ Partial Public Class Form5
         ' When nError is non-zero, the tick aborts before any status word is parsed.
         UNIT_MONITOR._STATUS = m.ReadUnitStatus(nError)
         If (nError <> 0) Then
-            tmp.AbortTimer()
+            form.AbortTimer()
             GoTo EndMethod
         End If
 
@@ -151,7 +147,7 @@ Partial Public Class Form5
             Dim op_up() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
             Dim op_open() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
             Dim op_stretch() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
-            Dim op_overcurernt() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
+            Dim op_overcurrent() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
             Dim op_err() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
             ' Each status word is a hex string, so "001A" parses to 26. It also parses with no
             ' sign, so "FFFF" gives 65535. MakeBits spreads the value over the 16 entries of the
@@ -167,7 +163,7 @@ Partial Public Class Form5
             MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(4), System.Globalization.NumberStyles.AllowHexSpecifier) _
                         , op_stretch)
             MyTool.MakeBits(Integer.Parse(UNIT_MONITOR._STATUS(5), System.Globalization.NumberStyles.AllowHexSpecifier) _
-                        , op_overcurernt)
+                        , op_overcurrent)
 
             ' Channels 0 to 3: when the channel's op_activate bit is 0, the LED is LimeGreen.
             ' Otherwise it is Red if op_down bit 0 is set or the channel's own word has bit 0 or 1
@@ -176,39 +172,39 @@ Partial Public Class Form5
                 If (op_activate(Dig) = 0) Then
                     Select Case (Dig)
                         Case 0
-                            dat.led21.ForeColor = System.Drawing.Color.LimeGreen
+                            form.led21.ForeColor = System.Drawing.Color.LimeGreen
                         Case 1
-                            dat.led22.ForeColor = System.Drawing.Color.LimeGreen
+                            form.led22.ForeColor = System.Drawing.Color.LimeGreen
                         Case 2
-                            dat.led23.ForeColor = System.Drawing.Color.LimeGreen
+                            form.led23.ForeColor = System.Drawing.Color.LimeGreen
                         Case 3
-                            dat.led24.ForeColor = System.Drawing.Color.LimeGreen
+                            form.led24.ForeColor = System.Drawing.Color.LimeGreen
                     End Select
                 Else
                     Select Case (Dig)
                         Case 0
                             If op_down(0) = 1 Or op_up(0) = 1 Or op_up(1) = 1 Then
-                                dat.led21.ForeColor = System.Drawing.Color.Red
+                                form.led21.ForeColor = System.Drawing.Color.Red
                             Else
-                                dat.led21.ForeColor = System.Drawing.Color.Black
+                                form.led21.ForeColor = System.Drawing.Color.Black
                             End If
                         Case 1
                             If op_down(0) = 1 Or op_open(0) = 1 Or op_open(1) = 1 Then
-                                dat.led22.ForeColor = System.Drawing.Color.Red
+                                form.led22.ForeColor = System.Drawing.Color.Red
                             Else
-                                dat.led22.ForeColor = System.Drawing.Color.Black
+                                form.led22.ForeColor = System.Drawing.Color.Black
                             End If
                         Case 2
                             If op_down(0) = 1 Or op_stretch(0) = 1 Or op_stretch(1) = 1 Then
-                                dat.led23.ForeColor = System.Drawing.Color.Red
+                                form.led23.ForeColor = System.Drawing.Color.Red
                             Else
-                                dat.led23.ForeColor = System.Drawing.Color.Black
+                                form.led23.ForeColor = System.Drawing.Color.Black
                             End If
                         Case 3
-                            If op_down(0) = 1 Or op_overcurernt(0) = 1 Or op_overcurernt(1) = 1 Then
-                                dat.led24.ForeColor = System.Drawing.Color.Red
+                            If op_down(0) = 1 Or op_overcurrent(0) = 1 Or op_overcurrent(1) = 1 Then
+                                form.led24.ForeColor = System.Drawing.Color.Red
                             Else
-                                dat.led24.ForeColor = System.Drawing.Color.Black
+                                form.led24.ForeColor = System.Drawing.Color.Black
                             End If
                     End Select
                 End If
@@ -217,13 +213,13 @@ Partial Public Class Form5
 
             ' The text is keyed only on Black, which gives LED_NG. LimeGreen and Red both give
             ' LED_OK.
-            dat.led21.Text = IIf(dat.led21.ForeColor.Equals(Color.Black), MyResource.GetString("LED_NG"), MyResource.GetString("LED_OK"))
-            dat.led22.Text = IIf(dat.led22.ForeColor.Equals(Color.Black), MyResource.GetString("LED_NG"), MyResource.GetString("LED_OK"))
-            dat.led23.Text = IIf(dat.led23.ForeColor.Equals(Color.Black), MyResource.GetString("LED_NG"), MyResource.GetString("LED_OK"))
-            dat.led24.Text = IIf(dat.led24.ForeColor.Equals(Color.Black), MyResource.GetString("LED_NG"), MyResource.GetString("LED_OK"))
+            form.led21.Text = IIf(form.led21.ForeColor.Equals(Color.Black), MyResource.GetString("LED_NG"), MyResource.GetString("LED_OK"))
+            form.led22.Text = IIf(form.led22.ForeColor.Equals(Color.Black), MyResource.GetString("LED_NG"), MyResource.GetString("LED_OK"))
+            form.led23.Text = IIf(form.led23.ForeColor.Equals(Color.Black), MyResource.GetString("LED_NG"), MyResource.GetString("LED_OK"))
+            form.led24.Text = IIf(form.led24.ForeColor.Equals(Color.Black), MyResource.GetString("LED_NG"), MyResource.GetString("LED_OK"))
 
 
-            dat.Label81.Text = IIf(op_down(5) = 1, _
+            form.Label81.Text = IIf(op_down(5) = 1, _
                 MyResource.GetString("STS_TRIGGER_ON"), MyResource.GetString("STS_TRIGGER_OFF"))
 
             ' The 0x80/0 block is read only when op_down bit 3 or 4 is set. Otherwise _80_0000
@@ -237,26 +233,26 @@ Partial Public Class Form5
 
             Dim d As Double
             If (op_down(4) = 1) Then
-                dat.Label62.Visible = True
+                form.Label62.Visible = True
                 d = Integer.Parse(UNIT_MONITOR._80_0000(3), System.Globalization.NumberStyles.AllowHexSpecifier)
                 ' The raw values 0x8000 and 0x7FFF are shown as N/A. Any other value is shown as a
                 ' whole number, so "001E" gives 30 plus the unit suffix.
-                dat.Label62.Text = IIf(d = &H8000 Or d = &H7FFF, NO_DISPLAY, String.Format("{0}{1}", d, MyResource.GetString("STR_TEMPERATURE")))
-                dat.Label61.Text = MyResource.GetString("STS_NG")
+                form.Label62.Text = IIf(d = &H8000 Or d = &H7FFF, NO_DISPLAY, String.Format("{0}{1}", d, MyResource.GetString("STR_TEMPERATURE")))
+                form.Label61.Text = MyResource.GetString("STS_NG")
             Else
-                dat.Label62.Visible = False
-                dat.Label61.Text = MyResource.GetString("STS_OK")
+                form.Label62.Visible = False
+                form.Label61.Text = MyResource.GetString("STS_OK")
             End If
 
             If (op_down(3) = 1) Then
-                dat.Label72.Visible = True
+                form.Label72.Visible = True
                 ' The raw value is scaled by 0.1 and shown with one decimal, so "0096" = 150 gives
                 ' "15.0".
-                dat.Label72.Text = String.Format("{0:F1}{1}", Integer.Parse(UNIT_MONITOR._80_0000(2), System.Globalization.NumberStyles.AllowHexSpecifier) * 0.1, MyResource.GetString("STR_PROGRESS_TIME"))
-                dat.Label71.Text = MyResource.GetString("STS_NG")
+                form.Label72.Text = String.Format("{0:F1}{1}", Integer.Parse(UNIT_MONITOR._80_0000(2), System.Globalization.NumberStyles.AllowHexSpecifier) * 0.1, MyResource.GetString("STR_PROGRESS_TIME"))
+                form.Label71.Text = MyResource.GetString("STS_NG")
             Else
-                dat.Label72.Visible = False
-                dat.Label71.Text = MyResource.GetString("STS_OK")
+                form.Label72.Visible = False
+                form.Label71.Text = MyResource.GetString("STS_OK")
             End If
 
             ' Only the first set bit among op_down bits 0, 1 and 2 is shown, in that order. Each
@@ -268,27 +264,26 @@ Partial Public Class Form5
                 End If
 
                 If op_down(0) = 1 Then
-                    dat.Label12.Visible = True
+                    form.Label12.Visible = True
                     d = Integer.Parse(UNIT_MONITOR._80_1000(0), System.Globalization.NumberStyles.AllowHexSpecifier)
                     ' 0x7FFF and 0 are shown as N/A. Any other value is divided by ValueRate, so
                     ' with a raw 500 and a ValueRate of 10 the label shows "50.0 V".
-                    dat.Label12.Text = IIf(d = &H7FFF Or d = 0, NO_DISPLAY, String.Format("{0:F1} V", d / MainForm.UNIT_PARAM_INFO(17).ValueRate))
-                    dat.Label11.Text = MyResource.GetString("STS_OV1")
+                    form.Label12.Text = IIf(d = &H7FFF Or d = 0, NO_DISPLAY, String.Format("{0:F1} V", d / MainForm.UNIT_PARAM_INFO(17).ValueRate))
+                    form.Label11.Text = MyResource.GetString("STS_OV1")
                 ElseIf op_down(1) = 1 Then
-                    dat.Label12.Visible = True
-                    dat.Label12.Visible = True
+                    form.Label12.Visible = True
                     d = Integer.Parse(UNIT_MONITOR._80_1000(1), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label12.Text = IIf(d = &H7FFF Or d = 0, NO_DISPLAY, String.Format("{0:F1} V", d / MainForm.UNIT_PARAM_INFO(17).ValueRate))
-                    dat.Label11.Text = MyResource.GetString("STS_OV2")
+                    form.Label12.Text = IIf(d = &H7FFF Or d = 0, NO_DISPLAY, String.Format("{0:F1} V", d / MainForm.UNIT_PARAM_INFO(17).ValueRate))
+                    form.Label11.Text = MyResource.GetString("STS_OV2")
                 ElseIf op_down(2) = 1 Then
-                    dat.Label12.Visible = True
+                    form.Label12.Visible = True
                     d = Integer.Parse(UNIT_MONITOR._80_1000(2), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label12.Text = IIf(d = &H7FFF Or d = 0, NO_DISPLAY, String.Format("{0:F1} V", d / MainForm.UNIT_PARAM_INFO(17).ValueRate))
-                    dat.Label11.Text = MyResource.GetString("STS_UV")
+                    form.Label12.Text = IIf(d = &H7FFF Or d = 0, NO_DISPLAY, String.Format("{0:F1} V", d / MainForm.UNIT_PARAM_INFO(17).ValueRate))
+                    form.Label11.Text = MyResource.GetString("STS_UV")
                 End If
             Else
-                dat.Label12.Visible = False
-                dat.Label11.Text = MyResource.GetString("STS_OK")
+                form.Label12.Visible = False
+                form.Label11.Text = MyResource.GetString("STS_OK")
             End If
 
             ' op_err is filled only when op_down bit 7 is set. Otherwise it stays all zero, and
@@ -302,11 +297,6 @@ Partial Public Class Form5
                             op_err)
             End If
 
-
-            Dim AllCs_U_Error As Integer = IIf(op_err(8) = 1 Or op_up(0) = 1 Or op_up(1) = 1 Or op_up(4) = 1, 1, 0)
-            Dim AllCs_S_Error As Integer = IIf(op_err(9) = 1 Or op_open(0) = 1 Or op_open(1) = 1 Or op_open(4) = 1, 1, 0)
-            Dim AllCs_H_Error As Integer = IIf(op_err(10) = 1 Or op_stretch(0) = 1 Or op_stretch(1) = 1 Or op_stretch(4) = 1, 1, 0)
-            Dim AllCs_OV_Error As Integer = IIf(op_err(11) = 1 Or op_overcurernt(0) = 1 Or op_overcurernt(1) = 1 Or op_overcurernt(4) = 1, 1, 0)
 
             ' These three blocks are read on every tick whatever the bits say. Element n of each
             ' block belongs to channel n, and any read error aborts the dialog.
@@ -334,112 +324,112 @@ Partial Public Class Form5
             ' UNIT_PARAM_INFO(34).ValueRate and shown in A.
             If (op_err(8) = 1 Or op_up(0) = 1 Or op_up(1) = 1 Or op_up(4) = 1) Then
                 If (op_err(8) = 1) Then
-                    dat.Label22.Visible = False
-                    dat.Label21.Text = MyResource.GetString("STS_SHORT")
+                    form.Label22.Visible = False
+                    form.Label21.Text = MyResource.GetString("STS_SHORT")
                 ElseIf (op_up(0) = 1) Then
-                    dat.Label22.Visible = True
+                    form.Label22.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1010(0), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label22.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label21.Text = MyResource.GetString("STS_UL")
+                    form.Label22.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label21.Text = MyResource.GetString("STS_UL")
                 ElseIf (op_up(1) = 1) Then
-                    dat.Label22.Visible = True
+                    form.Label22.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1020(0), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label22.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label21.Text = MyResource.GetString("STS_OE1")
+                    form.Label22.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label21.Text = MyResource.GetString("STS_OE1")
                 ElseIf (op_up(4) = 1) Then
-                    dat.Label22.Visible = True
+                    form.Label22.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1030(0), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label22.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label21.Text = MyResource.GetString("STS_OE2")
+                    form.Label22.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label21.Text = MyResource.GetString("STS_OE2")
 
                 End If
 
             Else
-                dat.Label22.Visible = False
-                dat.Label21.Text = MyResource.GetString("STS_OK")
+                form.Label22.Visible = False
+                form.Label21.Text = MyResource.GetString("STS_OK")
             End If
 
             If (op_err(9) = 1 Or op_open(0) = 1 Or op_open(1) = 1 Or op_open(4) = 1) Then
                 If (op_err(9) = 1) Then
-                    dat.Label32.Visible = False
-                    dat.Label31.Text = MyResource.GetString("STS_SHORT")
+                    form.Label32.Visible = False
+                    form.Label31.Text = MyResource.GetString("STS_SHORT")
                 ElseIf (op_open(0) = 1) Then
-                    dat.Label32.Visible = True
+                    form.Label32.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1010(1), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label32.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label31.Text = MyResource.GetString("STS_UL")
+                    form.Label32.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label31.Text = MyResource.GetString("STS_UL")
                 ElseIf (op_open(1) = 1) Then
-                    dat.Label32.Visible = True
+                    form.Label32.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1020(1), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label32.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label31.Text = MyResource.GetString("STS_OE1")
+                    form.Label32.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label31.Text = MyResource.GetString("STS_OE1")
                 ElseIf (op_open(4) = 1) Then
-                    dat.Label32.Visible = True
+                    form.Label32.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1030(1), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label32.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label31.Text = MyResource.GetString("STS_OE2")
+                    form.Label32.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label31.Text = MyResource.GetString("STS_OE2")
 
                 End If
 
             Else
-                dat.Label32.Visible = False
-                dat.Label31.Text = MyResource.GetString("STS_OK")
+                form.Label32.Visible = False
+                form.Label31.Text = MyResource.GetString("STS_OK")
             End If
 
             If (op_err(10) = 1 Or op_stretch(0) = 1 Or op_stretch(1) = 1 Or op_stretch(4) = 1) Then
                 If (op_err(10) = 1) Then
-                    dat.Label42.Visible = False
-                    dat.Label41.Text = MyResource.GetString("STS_SHORT")
+                    form.Label42.Visible = False
+                    form.Label41.Text = MyResource.GetString("STS_SHORT")
                 ElseIf (op_stretch(0) = 1) Then
-                    dat.Label42.Visible = True
+                    form.Label42.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1010(2), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label42.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label41.Text = MyResource.GetString("STS_UL")
+                    form.Label42.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label41.Text = MyResource.GetString("STS_UL")
                 ElseIf (op_stretch(1) = 1) Then
-                    dat.Label42.Visible = True
+                    form.Label42.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1020(2), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label42.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label41.Text = MyResource.GetString("STS_OE1")
+                    form.Label42.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label41.Text = MyResource.GetString("STS_OE1")
                 ElseIf (op_stretch(4) = 1) Then
-                    dat.Label42.Visible = True
+                    form.Label42.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1030(2), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label42.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label41.Text = MyResource.GetString("STS_OE2")
+                    form.Label42.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label41.Text = MyResource.GetString("STS_OE2")
 
                 End If
 
             Else
-                dat.Label42.Visible = False
-                dat.Label42.Update()
-                dat.Label41.Text = MyResource.GetString("STS_OK")
+                form.Label42.Visible = False
+                form.Label42.Update()
+                form.Label41.Text = MyResource.GetString("STS_OK")
             End If
 
 
-            If (op_err(11) = 1 Or op_overcurernt(0) = 1 Or op_overcurernt(1) = 1 Or op_overcurernt(4) = 1) Then
+            If (op_err(11) = 1 Or op_overcurrent(0) = 1 Or op_overcurrent(1) = 1 Or op_overcurrent(4) = 1) Then
                 If (op_err(11) = 1) Then
-                    dat.Label52.Visible = False
-                    dat.Label51.Text = MyResource.GetString("STS_SHORT")
-                ElseIf (op_overcurernt(0) = 1) Then
-                    dat.Label52.Visible = True
+                    form.Label52.Visible = False
+                    form.Label51.Text = MyResource.GetString("STS_SHORT")
+                ElseIf (op_overcurrent(0) = 1) Then
+                    form.Label52.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1010(3), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label52.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label51.Text = MyResource.GetString("STS_UL")
-                ElseIf (op_overcurernt(1) = 1) Then
-                    dat.Label52.Visible = True
+                    form.Label52.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label51.Text = MyResource.GetString("STS_UL")
+                ElseIf (op_overcurrent(1) = 1) Then
+                    form.Label52.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1020(3), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label52.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label51.Text = MyResource.GetString("STS_OE1")
-                ElseIf (op_overcurernt(4) = 1) Then
-                    dat.Label52.Visible = True
+                    form.Label52.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label51.Text = MyResource.GetString("STS_OE1")
+                ElseIf (op_overcurrent(4) = 1) Then
+                    form.Label52.Visible = True
                     x = Integer.Parse(UNIT_MONITOR._80_1030(3), System.Globalization.NumberStyles.AllowHexSpecifier)
-                    dat.Label52.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
-                    dat.Label51.Text = MyResource.GetString("STS_OE2")
+                    form.Label52.Text = IIf(x = &H7FFF, NO_DISPLAY, String.Format("{0:F1} A", x / MainForm.UNIT_PARAM_INFO(34).ValueRate))
+                    form.Label51.Text = MyResource.GetString("STS_OE2")
 
                 End If
 
             Else
-                dat.Label52.Visible = False
-                dat.Label51.Text = MyResource.GetString("STS_OK")
+                form.Label52.Visible = False
+                form.Label51.Text = MyResource.GetString("STS_OK")
             End If
         End If
 
@@ -447,7 +437,7 @@ Partial Public Class Form5
         GoTo EndMethod
 
 AbortOperation:
-        tmp.AbortTimer()
+        form.AbortTimer()
         GoTo EndMethod
 
 ' Every exit path after bRunning was set comes through here, so bRunning is cleared and
@@ -480,9 +470,6 @@ EndMethod:
             Me.Close()
             Exit Sub
         End If
-
-        Dim opset(15) As Integer
-        MyTool.MakeBits(59904, opset)
 
         Me.Label12.Visible = False
         Me.Label22.Visible = False

@@ -41,8 +41,6 @@ Public Class Form6
 
     Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim a = String.Format("({0}～{1})", min_interval, max_interval)
-
     End Sub
 
     Private Sub TextBox_Lost_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval.Leave, Interval.LostFocus
@@ -58,9 +56,7 @@ Public Class Form6
         End Try
 
         If ctrl Is Interval Then
-            ' The bounds 1 and 60 must stay equal to min_interval, max_interval and the Minimum
-            ' and Maximum set on Interval.
-            If value >= 1 And value <= 60 Then
+            If value >= min_interval And value <= max_interval Then
                 Return
             End If
         End If
@@ -74,7 +70,7 @@ error_exit:
         MessageBox.Show(Me, MyResource.GetString("MSG_TEXTBOX_VALUE_INVALID"), MyResource.GetString("APP_TITLE"))
     End Sub
 
-    Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Interval.KeyPress
+    Private Sub TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Interval.KeyPress
         Dim bCtlChar As Boolean
         bCtlChar = False
         ' Chr(1) to Chr(26) are the Ctrl+A to Ctrl+Z characters. They pass through so that editing

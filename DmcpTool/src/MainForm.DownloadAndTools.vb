@@ -3,8 +3,6 @@ Partial Public Class MainForm
 
     ' 8.00.04 ？？？？？するため
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
-        Dim SendFrame As New CompoWay.SEND_FRAME
-        Dim RecvFrame As New CompoWay.RECV_FRAME
         Dim retcode As Integer
 
         If Com.Open <> 0 Then
@@ -112,9 +110,7 @@ Partial Public Class MainForm
             UNIT_MEMORY._81_0040(1) = String.Format("{0:X4}", CType(Double.Parse(Me.TextBox2_22.Text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowDecimalPoint) * UNIT_PARAM_INFO(36).ValueRate, Int32))
             UNIT_MEMORY._81_0040(2) = String.Format("{0:X4}", CType(Double.Parse(Me.TextBox2_23.Text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowDecimalPoint) * UNIT_PARAM_INFO(36).ValueRate, Int32))
             UNIT_MEMORY._81_0040(3) = String.Format("{0:X4}", CType(Double.Parse(Me.TextBox2_24.Text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowDecimalPoint) * UNIT_PARAM_INFO(36).ValueRate, Int32))
-            ' 64, 80, 96 and 112 are &H40, &H50, &H60 and &H70, matching the 81-0040 to 81-0070
-            ' headings.
-            WriteUnitData(&H81, 64, 4, UNIT_MEMORY._81_0040(0) & UNIT_MEMORY._81_0040(1) & UNIT_MEMORY._81_0040(2) & UNIT_MEMORY._81_0040(3), retcode)
+            WriteUnitData(&H81, &H40, 4, UNIT_MEMORY._81_0040(0) & UNIT_MEMORY._81_0040(1) & UNIT_MEMORY._81_0040(2) & UNIT_MEMORY._81_0040(3), retcode)
 
             If retcode <> 0 Then
                 GoTo error_proc
@@ -125,7 +121,7 @@ Partial Public Class MainForm
             UNIT_MEMORY._81_0050(1) = String.Format("{0:X4}", CType(Double.Parse(Me.TextBox2_32.Text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowDecimalPoint) * UNIT_PARAM_INFO(37).ValueRate, Int32))
             UNIT_MEMORY._81_0050(2) = String.Format("{0:X4}", CType(Double.Parse(Me.TextBox2_33.Text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowDecimalPoint) * UNIT_PARAM_INFO(37).ValueRate, Int32))
             UNIT_MEMORY._81_0050(3) = String.Format("{0:X4}", CType(Double.Parse(Me.TextBox2_34.Text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowDecimalPoint) * UNIT_PARAM_INFO(37).ValueRate, Int32))
-            WriteUnitData(&H81, 80, 4, UNIT_MEMORY._81_0050(0) & UNIT_MEMORY._81_0050(1) & UNIT_MEMORY._81_0050(2) & UNIT_MEMORY._81_0050(3), retcode)
+            WriteUnitData(&H81, &H50, 4, UNIT_MEMORY._81_0050(0) & UNIT_MEMORY._81_0050(1) & UNIT_MEMORY._81_0050(2) & UNIT_MEMORY._81_0050(3), retcode)
 
             If retcode <> 0 Then
                 GoTo error_proc
@@ -136,7 +132,7 @@ Partial Public Class MainForm
             UNIT_MEMORY._81_0060(1) = String.Format("{0:X4}", CType(Double.Parse(Me.TextBox2_42.Text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowDecimalPoint) * UNIT_PARAM_INFO(38).ValueRate, Int32))
             UNIT_MEMORY._81_0060(2) = String.Format("{0:X4}", CType(Double.Parse(Me.TextBox2_43.Text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowDecimalPoint) * UNIT_PARAM_INFO(38).ValueRate, Int32))
             UNIT_MEMORY._81_0060(3) = String.Format("{0:X4}", CType(Double.Parse(Me.TextBox2_44.Text, Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowDecimalPoint) * UNIT_PARAM_INFO(38).ValueRate, Int32))
-            WriteUnitData(&H81, 96, 4, UNIT_MEMORY._81_0060(0) & UNIT_MEMORY._81_0060(1) & UNIT_MEMORY._81_0060(2) & UNIT_MEMORY._81_0060(3), retcode)
+            WriteUnitData(&H81, &H60, 4, UNIT_MEMORY._81_0060(0) & UNIT_MEMORY._81_0060(1) & UNIT_MEMORY._81_0060(2) & UNIT_MEMORY._81_0060(3), retcode)
 
             If retcode <> 0 Then
                 GoTo error_proc
@@ -147,7 +143,7 @@ Partial Public Class MainForm
             UNIT_MEMORY._81_0070(1) = String.Format("{0:X4}", (Me.ComboBox2_32.SelectedIndex))
             UNIT_MEMORY._81_0070(2) = String.Format("{0:X4}", (Me.ComboBox2_33.SelectedIndex))
             UNIT_MEMORY._81_0070(3) = String.Format("{0:X4}", (Me.ComboBox2_34.SelectedIndex))
-            WriteUnitData(&H81, 112, 4, UNIT_MEMORY._81_0070(0) & UNIT_MEMORY._81_0070(1) & UNIT_MEMORY._81_0070(2) & UNIT_MEMORY._81_0070(3), retcode)
+            WriteUnitData(&H81, &H70, 4, UNIT_MEMORY._81_0070(0) & UNIT_MEMORY._81_0070(1) & UNIT_MEMORY._81_0070(2) & UNIT_MEMORY._81_0070(3), retcode)
 
             If retcode <> 0 Then
                 GoTo error_proc
@@ -184,8 +180,6 @@ end_proc:
 
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Focus()
-        Dim SendFrame As New CompoWay.SEND_FRAME
-        Dim RecvFrame As New CompoWay.RECV_FRAME
         Dim retcode As Integer
 
         If Com.Open <> 0 Then
@@ -211,8 +205,6 @@ end_proc:
 
     ' 8.13.01 初期化処理
     Private Sub MenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem21.Click
-        Dim SendFrame As New CompoWay.SEND_FRAME
-        Dim RecvFrame As New CompoWay.RECV_FRAME
         Dim retcode As Integer
 
         ' 初期化してもよろしいですか
@@ -285,7 +277,6 @@ Public Class ParamItem
         ' An empty ParamArray gives an upper bound of -1, which makes Value an empty array.
         ReDim Me.Value(value.Length - 1)
         For i As Integer = 0 To value.Length - 1
-            Me.Value(i) = New Control
             Me.Value(i) = value(i)
         Next
     End Sub

@@ -154,7 +154,7 @@ err1:
     End Sub
 
 
-    Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2_11.KeyPress, TextBox2_12.KeyPress, TextBox2_13.KeyPress, TextBox2_14.KeyPress, TextBox2_21.KeyPress, TextBox2_22.KeyPress, TextBox2_23.KeyPress, TextBox2_24.KeyPress, TextBox2_31.KeyPress, TextBox2_32.KeyPress, TextBox2_33.KeyPress, TextBox2_34.KeyPress, TextBox2_41.KeyPress, TextBox2_42.KeyPress, TextBox2_43.KeyPress, TextBox2_44.KeyPress, TextBox1_1.KeyPress, TextBox1_2.KeyPress, TextBox1_3.KeyPress, TextBox1_4.KeyPress
+    Private Sub TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2_11.KeyPress, TextBox2_12.KeyPress, TextBox2_13.KeyPress, TextBox2_14.KeyPress, TextBox2_21.KeyPress, TextBox2_22.KeyPress, TextBox2_23.KeyPress, TextBox2_24.KeyPress, TextBox2_31.KeyPress, TextBox2_32.KeyPress, TextBox2_33.KeyPress, TextBox2_34.KeyPress, TextBox2_41.KeyPress, TextBox2_42.KeyPress, TextBox2_43.KeyPress, TextBox2_44.KeyPress, TextBox1_1.KeyPress, TextBox1_2.KeyPress, TextBox1_3.KeyPress, TextBox1_4.KeyPress
         Dim disable_ctrl As Boolean = False
 
 
@@ -173,7 +173,7 @@ err1:
     End Sub
 
 
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown, Tab.KeyDown
+    Private Sub Form_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown, Tab.KeyDown
 
         ' Enter moves focus forward like Tab and Shift+Enter moves it backward, wrapping past the
         ' last control. Ctrl+Enter is left alone.
@@ -222,41 +222,22 @@ err1:
     ''' Nothing.
     ''' </summary>
     Public Function ReadUnitData(ByVal nVarType As Integer, ByVal nAddr As Integer, ByVal nCount As Integer) As String()
-        Dim ret_value As String()
-
-
         Dim nRet As Integer
-        ret_value = ReadUnitData(nVarType, nAddr, nCount, nRet)
-
-        Return ret_value
+        Return ReadUnitData(nVarType, nAddr, nCount, nRet)
 
     End Function
 
     Public Function ReadUnitData(ByVal nVarType As Integer, ByVal nAddr As Integer, ByVal nCount As Integer, ByRef ret As Integer) As String()
-        Dim ret_value As String()
-
-
-        ret_value = ExcuteCommand("0101", nVarType, nAddr, nCount, "", ret)
-
-        Return ret_value
+        Return ExcuteCommand("0101", nVarType, nAddr, nCount, "", ret)
 
     End Function
 
     Public Function ReadUnit(ByVal nVarType As Integer, ByVal nAddr As Integer, ByVal nCount As Integer, ByRef ret As Integer) As String()
-        Dim ret_value As String()
-
-
-        ret_value = ExcuteCommand("2001", nVarType, nAddr, nCount, "", ret)
-
-        Return ret_value
+        Return ExcuteCommand("2001", nVarType, nAddr, nCount, "", ret)
 
     End Function
     Public Function WriteUnit(ByVal nVarType As Integer, ByVal nAddr As Integer, ByVal nCount As Integer, ByVal sData As String, ByRef ret As Integer)
-        Dim ret_value As String()
-
-        ret_value = ExcuteCommand("2002", nVarType, nAddr, nCount, sData, ret)
-
-        Return ret_value
+        Return ExcuteCommand("2002", nVarType, nAddr, nCount, sData, ret)
 
     End Function
 
@@ -275,11 +256,7 @@ err1:
     ''' Command "0601" returns six fields of 2 characters each.
     ''' </summary>
     Public Function ReadUnitStatus(ByRef ret As Integer) As String()
-        Dim ret_value As String()
-
-        ret_value = ExcuteCommand("0601", 0, 0, 6, "", ret)
-
-        Return ret_value
+        Return ExcuteCommand("0601", 0, 0, 6, "", ret)
 
     End Function
 
@@ -288,11 +265,7 @@ err1:
     ''' Command "0501" returns two fields of 20 characters each.
     ''' </summary>
     Public Function ReadUnitInfomation(ByRef ret As Integer) As String()
-        Dim ret_value As String()
-
-        ret_value = ExcuteCommand("0501", 0, 0, 2, "", ret)
-
-        Return ret_value
+        Return ExcuteCommand("0501", 0, 0, 2, "", ret)
 
     End Function
 
@@ -302,11 +275,7 @@ err1:
     ''' yields an empty array.
     ''' </summary>
     Public Function ExcuteCommandSimple(ByVal nCmd As String, ByRef ret As Integer) As String()
-        Dim ret_value As String()
-
-        ret_value = ExcuteCommand(nCmd, 0, 0, 0, "", ret)
-
-        Return ret_value
+        Return ExcuteCommand(nCmd, 0, 0, 0, "", ret)
 
     End Function
 
@@ -323,7 +292,7 @@ err1:
         Dim ch_size As Integer = 4
         Dim i As Integer
 
-        Dim send_frame As New SEND_FRAME()
+        Dim send_frame As SEND_FRAME
         Dim recv_frame As New RECV_FRAME()
         Dim recv_data As String
         Dim recv_end_code As String
@@ -455,9 +424,6 @@ err1:
         Dim ret As Integer
 
         Me.Focus()
-        Dim send_frame As New SEND_FRAME
-        Dim recv_frame As New RECV_FRAME
-        Dim recv_data As String
         If MessageBox.Show(Me, MyResource.GetString("UPLOAD_CHECK"), ApplicationTitle, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then
             Return
         End If
@@ -466,35 +432,34 @@ err1:
             MessageBox.Show(Me, String.Format(MyResource.GetString("COM_OPENERROR"), Com.Param.PortNo), MyResource.GetString("APP_TITLE"))
         Else
 
-            send_frame.bcc_code = 1
             ' Discards stale received bytes before the first read.
             Com.ClearBuffer()
 
             ' Every block is read before any control is filled, so a failed read leaves the screen
-            ' unchanged. Type 129 is &H81, the prefix used in the UNIT_MEMORY field names.
-            UNIT_MEMORY._81_F000 = ReadUnitData(129, &HF000, 6, ret)
+            ' unchanged.
+            UNIT_MEMORY._81_F000 = ReadUnitData(&H81, &HF000, 6, ret)
             If UNIT_MEMORY._81_F000 Is Nothing Then GoTo error_handler
 
 
-            UNIT_MEMORY._81_0004 = ReadUnitData(129, 4, 1, ret)
+            UNIT_MEMORY._81_0004 = ReadUnitData(&H81, 4, 1, ret)
             If UNIT_MEMORY._81_0004 Is Nothing Then GoTo error_handler
 
-            UNIT_MEMORY._81_0000 = ReadUnitData(129, 0, 5, ret)
+            UNIT_MEMORY._81_0000 = ReadUnitData(&H81, 0, 5, ret)
             If UNIT_MEMORY._81_0000 Is Nothing Then GoTo error_handler
 
-            UNIT_MEMORY._81_0010 = ReadUnitData(129, &H10, 4, ret)
+            UNIT_MEMORY._81_0010 = ReadUnitData(&H81, &H10, 4, ret)
             If UNIT_MEMORY._81_0010 Is Nothing Then GoTo error_handler
-            UNIT_MEMORY._81_0020 = ReadUnitData(129, &H20, 4, ret)
+            UNIT_MEMORY._81_0020 = ReadUnitData(&H81, &H20, 4, ret)
             If UNIT_MEMORY._81_0020 Is Nothing Then GoTo error_handler
-            UNIT_MEMORY._81_0030 = ReadUnitData(129, &H30, 4, ret)
+            UNIT_MEMORY._81_0030 = ReadUnitData(&H81, &H30, 4, ret)
             If UNIT_MEMORY._81_0030 Is Nothing Then GoTo error_handler
-            UNIT_MEMORY._81_0040 = ReadUnitData(129, &H40, 4, ret)
+            UNIT_MEMORY._81_0040 = ReadUnitData(&H81, &H40, 4, ret)
             If UNIT_MEMORY._81_0040 Is Nothing Then GoTo error_handler
-            UNIT_MEMORY._81_0050 = ReadUnitData(129, &H50, 4, ret)
+            UNIT_MEMORY._81_0050 = ReadUnitData(&H81, &H50, 4, ret)
             If UNIT_MEMORY._81_0050 Is Nothing Then GoTo error_handler
-            UNIT_MEMORY._81_0060 = ReadUnitData(129, &H60, 4, ret)
+            UNIT_MEMORY._81_0060 = ReadUnitData(&H81, &H60, 4, ret)
             If UNIT_MEMORY._81_0060 Is Nothing Then GoTo error_handler
-            UNIT_MEMORY._81_0070 = ReadUnitData(129, &H70, 4, ret)
+            UNIT_MEMORY._81_0070 = ReadUnitData(&H81, &H70, 4, ret)
             If UNIT_MEMORY._81_0070 Is Nothing Then GoTo error_handler
 
             '入力調整
@@ -507,7 +472,7 @@ err1:
             dlgSpetialSetting.ComboBox4.SelectedIndex = Integer.Parse(UNIT_MEMORY._81_F000(4), NumberStyles.AllowHexSpecifier)
             dlgSpetialSetting.TextBox2.Text = Integer.Parse(UNIT_MEMORY._81_F000(5), NumberStyles.AllowHexSpecifier).ToString()
 
-            dlgSpetialSetting.ComboBox5.SelectedIndex = Integer.Parse(UNIT_MEMORY._81_0000(4), NumberStyles.AllowHexSpecifier).ToString()
+            dlgSpetialSetting.ComboBox5.SelectedIndex = Integer.Parse(UNIT_MEMORY._81_0000(4), NumberStyles.AllowHexSpecifier)
 
             '制御パラメータ
             TextBox1_1.Text = String.Format("{0:F1}", Integer.Parse(UNIT_MEMORY._81_0000(0), NumberStyles.AllowHexSpecifier) / UNIT_PARAM_INFO(16).ValueRate)

@@ -167,7 +167,7 @@ Partial Public Class MainForm
         'ダイヤログ形式にすることにより、変換用変数は除去しました。
         ' ユニットID設定
         TextBox1.Text = UNIT_PARAM_INFO(0).DefValue '11-11
-        ' dlgSpetialSetting must already exist. Form1_Load creates it before calling this.
+        ' dlgSpetialSetting must already exist. MainForm_Load creates it before calling this.
         dlgSpetialSetting.TextBox1.Text = UNIT_PARAM_INFO(6).DefValue ' n36
         ' データ長設定
         dlgSpetialSetting.ComboBox1.Text = UNIT_PARAM_INFO(7).DefValue 'n37
@@ -229,7 +229,7 @@ Partial Public Class MainForm
 
     End Function
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' メンバー変数初期化
         dlgSpetialSetting = New Form2
 
@@ -371,7 +371,7 @@ Partial Public Class MainForm
                         CType(theDialog, Form4).Interval = interval
                 End Select
                 ' Modal, so this loop waits until the monitor window closes.
-                Dim ret As DialogResult = theDialog.ShowDialog(Me)
+                theDialog.ShowDialog(Me)
 
                 'メインウィンドウに描画命令を送る
                 Comm.ComCtrlBase.DoDrawEvent()

@@ -263,10 +263,10 @@ Partial Public Class MainForm
                         ' The stored value is raw and divided by the rate, then shown with one
                         ' decimal. For example, 250 with a rate of 10 shows "25.0".
                         Me.TextBox1_1.Text = String.Format("{0:F1}", _
-                            Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(16).ValueRate))
+                            CDbl(values(1)) / UNIT_PARAM_INFO(16).ValueRate)
                     Case UNIT_PARAM_INFO(17).Title
                         Me.TextBox1_2.Text = String.Format("{0:F1}", _
-                            Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(17).ValueRate))
+                            CDbl(values(1)) / UNIT_PARAM_INFO(17).ValueRate)
                     Case UNIT_PARAM_INFO(18).Title
                         ' The quotient is kept whole, as FixUIValue keeps this box: CInt rounds
                         ' halves to even, so 1234 with a rate of 10 gives "123".
@@ -274,7 +274,7 @@ Partial Public Class MainForm
                             CInt(CDbl(values(1)) / UNIT_PARAM_INFO(18).ValueRate))
                     Case UNIT_PARAM_INFO(19).Title
                         Me.TextBox1_4.Text = String.Format("{0:F1}", _
-                            Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(19).ValueRate))
+                            CDbl(values(1)) / UNIT_PARAM_INFO(19).ValueRate)
 
                 End Select
 
@@ -299,16 +299,16 @@ Partial Public Class MainForm
                     Select Case comboindex
                         Case 1
                             Me.TextBox2_11.Text = String.Format("{0:F1}", _
-                                Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(34).ValueRate))
+                                CDbl(values(1)) / UNIT_PARAM_INFO(34).ValueRate)
                         Case 2
                             Me.TextBox2_12.Text = String.Format("{0:F1}", _
-                                Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(34).ValueRate))
+                                CDbl(values(1)) / UNIT_PARAM_INFO(34).ValueRate)
                         Case 3
                             Me.TextBox2_13.Text = String.Format("{0:F1}", _
-                                Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(34).ValueRate))
+                                CDbl(values(1)) / UNIT_PARAM_INFO(34).ValueRate)
                         Case 4
                             Me.TextBox2_14.Text = String.Format("{0:F1}", _
-                                Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(34).ValueRate))
+                                CDbl(values(1)) / UNIT_PARAM_INFO(34).ValueRate)
                     End Select
                 Else
                     If (values(0) = UNIT_PARAM_INFO(35).Title) Then
@@ -329,16 +329,16 @@ Partial Public Class MainForm
                         Select Case comboindex
                             Case 1
                                 Me.TextBox2_21.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(36).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(36).ValueRate)
                             Case 2
                                 Me.TextBox2_22.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(36).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(36).ValueRate)
                             Case 3
                                 Me.TextBox2_23.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(36).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(36).ValueRate)
                             Case 4
                                 Me.TextBox2_24.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(36).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(36).ValueRate)
                         End Select
                     Else
                     If (values(0) = UNIT_PARAM_INFO(37).Title) Then
@@ -346,16 +346,16 @@ Partial Public Class MainForm
                         Select Case comboindex
                             Case 1
                                 Me.TextBox2_31.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(37).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(37).ValueRate)
                             Case 2
                                 Me.TextBox2_32.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(37).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(37).ValueRate)
                             Case 3
                                 Me.TextBox2_33.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(37).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(37).ValueRate)
                             Case 4
                                 Me.TextBox2_34.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(37).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(37).ValueRate)
                         End Select
                     Else
                     If (values(0) = UNIT_PARAM_INFO(38).Title) Then
@@ -363,16 +363,16 @@ Partial Public Class MainForm
                         Select Case comboindex
                             Case 1
                                 Me.TextBox2_41.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(38).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(38).ValueRate)
                             Case 2
                                 Me.TextBox2_42.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(38).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(38).ValueRate)
                             Case 3
                                 Me.TextBox2_43.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(38).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(38).ValueRate)
                             Case 4
                                 Me.TextBox2_44.Text = String.Format("{0:F1}", _
-                                    Double.Parse(CDbl(values(1)) / UNIT_PARAM_INFO(38).ValueRate))
+                                    CDbl(values(1)) / UNIT_PARAM_INFO(38).ValueRate)
                         End Select
                     Else
                     If (values(0) = UNIT_PARAM_INFO(39).Title) Then
