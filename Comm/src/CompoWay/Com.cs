@@ -66,9 +66,8 @@ namespace CompoWay
 			this.command = _command;
 			this.data = _data;
 			this.etx_code=(byte)ComCtrlBase.ETX;
-			byte [] msg_bytes = this.GetBytes();
-			// GetBytes has already stored the BCC; this reads it back again from the last byte.
-			this.bcc_code = msg_bytes[msg_bytes.Length-1];
+			// GetBytes stores the BCC in bcc_code.
+			this.GetBytes();
 		}
 		public byte[] GetBytes(){
 			return GetBytes(true);
@@ -100,13 +99,13 @@ namespace CompoWay
 		}
 	}
 	public class RECV_FRAME{
-		public byte stx_code=(byte)255;
+		public byte stx_code=255;
 		public string node = "99";
 		public string sub_adr = "99";
 		public string end_code = "99";
 		public string command = "9999";
 		public string data = "";
-		public byte etx_code=(byte)255;
+		public byte etx_code=255;
 		public byte bcc_code = 255;
 
 		public RECV_FRAME(){}
