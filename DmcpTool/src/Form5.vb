@@ -140,15 +140,13 @@ Partial Public Class Form5
         End If
 
         If (1 = 1) Then
-            Dim bit0 As Integer
-            bit0 = 0
-            Dim op_activate() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
-            Dim op_down() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
-            Dim op_up() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
-            Dim op_open() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
-            Dim op_stretch() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
-            Dim op_overcurrent() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
-            Dim op_err() As Integer = {bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0, bit0}
+            Dim op_activate(15) As Integer
+            Dim op_down(15) As Integer
+            Dim op_up(15) As Integer
+            Dim op_open(15) As Integer
+            Dim op_stretch(15) As Integer
+            Dim op_overcurrent(15) As Integer
+            Dim op_err(15) As Integer
             ' Each status word is a hex string, so "001A" parses to 26. It also parses with no
             ' sign, so "FFFF" gives 65535. MakeBits spreads the value over the 16 entries of the
             ' array, one 0 or 1 per bit position.

@@ -155,18 +155,18 @@ err1:
 
 
     Private Sub TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2_11.KeyPress, TextBox2_12.KeyPress, TextBox2_13.KeyPress, TextBox2_14.KeyPress, TextBox2_21.KeyPress, TextBox2_22.KeyPress, TextBox2_23.KeyPress, TextBox2_24.KeyPress, TextBox2_31.KeyPress, TextBox2_32.KeyPress, TextBox2_33.KeyPress, TextBox2_34.KeyPress, TextBox2_41.KeyPress, TextBox2_42.KeyPress, TextBox2_43.KeyPress, TextBox2_44.KeyPress, TextBox1_1.KeyPress, TextBox1_2.KeyPress, TextBox1_3.KeyPress, TextBox1_4.KeyPress
-        Dim disable_ctrl As Boolean = False
+        Dim bCtlChar As Boolean = False
 
 
         ' Codes 1 to 26 are Ctrl+A to Ctrl+Z. They are let through so shortcuts such as Ctrl+C (3)
         ' and Ctrl+V (22) still work; Backspace (8) also falls in this range.
-        If AscW(e.KeyChar) >= 1 And AscW(e.KeyChar) <= 26 Then disable_ctrl = True
+        If AscW(e.KeyChar) >= 1 And AscW(e.KeyChar) <= 26 Then bCtlChar = True
 
 
         ' Only digits, "." and control keys reach the box, so a minus sign is rejected. Pasted
         ' text and repeated dots are not filtered here; the parse in the leave handler is what
         ' catches them.
-        If Not (Char.IsNumber(e.KeyChar) Or disable_ctrl = True) And e.KeyChar <> vbBack And e.KeyChar <> "."c Then
+        If Not (Char.IsNumber(e.KeyChar) Or bCtlChar = True) And e.KeyChar <> vbBack And e.KeyChar <> "."c Then
             e.Handled = True
             Exit Sub
         End If
